@@ -503,4 +503,263 @@ Partial Public Class dsProduct
         Me.relationFK_Nop_Product_Manufacturer_Mapping_Nop_Manufacturer11 = Me.Relations("FK_Nop_Product_Manufacturer_Mapping_Nop_Manufacturer11")
     End Sub
     
+    Public Delegate Sub Nop_ProductRowChangeEventHandler(ByVal sender As Object, ByVal e As Nop_ProductRowChangeEvent)
+    
+    Public Delegate Sub Nop_ManufacturerRowChangeEventHandler(ByVal sender As Object, ByVal e As Nop_ManufacturerRowChangeEvent)
+    
+    Public Delegate Sub NoP_TaxRowChangeEventHandler(ByVal sender As Object, ByVal e As NoP_TaxRowChangeEvent)
+    
+    Public Delegate Sub Nop_SettingRowChangeEventHandler(ByVal sender As Object, ByVal e As Nop_SettingRowChangeEvent)
+    
+    Public Delegate Sub Nop_ProductVariantRowChangeEventHandler(ByVal sender As Object, ByVal e As Nop_ProductVariantRowChangeEvent)
+    
+    Public Delegate Sub Nop_ProductPictureRowChangeEventHandler(ByVal sender As Object, ByVal e As Nop_ProductPictureRowChangeEvent)
+    
+    Public Delegate Sub Nop_PictureRowChangeEventHandler(ByVal sender As Object, ByVal e As Nop_PictureRowChangeEvent)
+    
+    Public Delegate Sub vw_ProductToProductVariantRowChangeEventHandler(ByVal sender As Object, ByVal e As vw_ProductToProductVariantRowChangeEvent)
+    
+    Public Delegate Sub vw_ProductCategoryMapRowChangeEventHandler(ByVal sender As Object, ByVal e As vw_ProductCategoryMapRowChangeEvent)
+    
+    Public Delegate Sub vw_ProductImagesRowChangeEventHandler(ByVal sender As Object, ByVal e As vw_ProductImagesRowChangeEvent)
+    
+    Public Delegate Sub Nop_RelatedProductRowChangeEventHandler(ByVal sender As Object, ByVal e As Nop_RelatedProductRowChangeEvent)
+    
+    Public Delegate Sub Nop_DownloadRowChangeEventHandler(ByVal sender As Object, ByVal e As Nop_DownloadRowChangeEvent)
+    
+    Public Delegate Sub Nop_Product_Manufacturer_MappingRowChangeEventHandler(ByVal sender As Object, ByVal e As Nop_Product_Manufacturer_MappingRowChangeEvent)
+    
+    Public Delegate Sub vw_ProductManufacturerMapRowChangeEventHandler(ByVal sender As Object, ByVal e As vw_ProductManufacturerMapRowChangeEvent)
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class vw_ProductToProductVariantRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As vw_ProductToProductVariantRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As vw_ProductToProductVariantRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As vw_ProductToProductVariantRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class vw_ProductManufacturerMapRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As vw_ProductManufacturerMapRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As vw_ProductManufacturerMapRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As vw_ProductManufacturerMapRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class vw_ProductImagesRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As vw_ProductImagesRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As vw_ProductImagesRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As vw_ProductImagesRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class vw_ProductCategoryMapRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As vw_ProductCategoryMapRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As vw_ProductCategoryMapRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As vw_ProductCategoryMapRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class Nop_RelatedProductRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As Nop_RelatedProductRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As Nop_RelatedProductRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As Nop_RelatedProductRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class Nop_Product_Manufacturer_MappingRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As Nop_Product_Manufacturer_MappingRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As Nop_Product_Manufacturer_MappingRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As Nop_Product_Manufacturer_MappingRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class Nop_DownloadRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As Nop_DownloadRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As Nop_DownloadRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As Nop_DownloadRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
 End Class

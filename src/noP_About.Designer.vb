@@ -80,7 +80,7 @@ Partial Class noP_About
         Me.LabelProductName.ForeColor = System.Drawing.SystemColors.Desktop
         Me.LabelProductName.Location = New System.Drawing.Point(156, 0)
         Me.LabelProductName.Margin = New System.Windows.Forms.Padding(0)
-        Me.LabelProductName.MaximumSize = New System.Drawing.Size(0, 17)
+        Me.LabelProductName.MaximumSize = New System.Drawing.Size(0, 18)
         Me.LabelProductName.Name = "LabelProductName"
         Me.LabelProductName.Size = New System.Drawing.Size(116, 17)
         Me.LabelProductName.TabIndex = 0

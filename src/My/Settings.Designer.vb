@@ -40,20 +40,6 @@ Namespace My
             End Get
         End Property
         
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
-         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=sqlhost.example\CLOUDSERVICE;Initial Catalog=WelnonoDataspose;Integrated Sec"& _ 
-            "urity=True"),  _
-         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString)>  _
-        Public Property cs() As String
-            Get
-                Return CType(Me("cs"),String)
-            End Get
-            Set
-                Me("cs") = value
-            End Set
-        End Property
-        
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("YOUR_SECURITY_KEY")>  _
