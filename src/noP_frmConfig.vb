@@ -19,7 +19,7 @@ Public Class noP_frmConfig
         ' These values are saved before the test runs, so they stay saved even when the test fails
         ' or no authentication type is chosen.
         SetAppConfig("Servername", txtServerName.Text)
-        SetAppConfig("Databasename", txtDBName.Text)
+        SetAppConfig("DatabaseName", txtDBName.Text)
         SetAppConfig("Username", txtUserName.Text)
         SetAppConfig("Password", txtPassword.Text)
         ' Save then Reload, so the settings read next come from the file just written.
