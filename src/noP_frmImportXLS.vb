@@ -697,7 +697,7 @@ Public Class noP_frmImportXLS
                         Try
 
                             objFS = New FileStream(tmpImageNameWithPath, FileMode.Open)
-                            ReDim imgBuf(objFS.Length)
+                            ReDim imgBuf(objFS.Length - 1)
                             objFS.Read(imgBuf, 0, objFS.Length)
                             objFS.Close()
                         Catch ex As Exception
@@ -723,7 +723,7 @@ Public Class noP_frmImportXLS
                         Try
 
                             objFS = New FileStream(tmpImageNameWithPath, FileMode.Open)
-                            ReDim imgBuf(objFS.Length)
+                            ReDim imgBuf(objFS.Length - 1)
                             objFS.Read(imgBuf, 0, objFS.Length)
                             objFS.Close()
                         Catch ex As Exception

@@ -1,13 +1,53 @@
 Public Class StartupTests
-    <Fact>
-    Public Sub StartWithoutDatabaseOpensConfiguration()
+    Implements IClassFixture(Of TestStore)
+
+    Private ReadOnly store As TestStore
+
+    Public Sub New(ByVal store As TestStore)
+        Me.store = store
+    End Sub
+
+    ''' <summary>Starts the program's first form and returns the screen it leads to.</summary>
+    Private Shared Function Start() As Form
         Dim startup As New quaneRex.frmStartup
         startup.Show()
-        Dim config = Application.OpenForms.OfType(Of quaneRex.noP_frmConfig)().Single()
-        Assert.True(config.Visible)
         Assert.False(startup.Visible)
-        Assert.False(config.ImportXLSToolStripMenuItem.Enabled)
-        config.Close()
+        Dim shown = FormsCollection().Single()
         startup.Close()
+        shown.Close()
+        Return shown
+    End Function
+
+    Private Shared Function FormsCollection() As IEnumerable(Of Form)
+        Return quaneRex.FormsCollection.Forms.OfType(Of Form)().Where(Function(f) f.Visible And Not TypeOf f Is quaneRex.frmStartup).ToList
+    End Function
+
+    ''' <summary>Saves a connection as the configuration screen's Test and Save do.</summary>
+    Private Sub SaveConnection(ByVal password As String)
+        quaneRex.My.Settings.Servername = store.Server
+        quaneRex.My.Settings.DatabaseName = TestStore.Catalog
+        quaneRex.My.Settings.Username = TestStore.User
+        quaneRex.My.Settings.Password = password
+        TestStore.SaveConnection(store.ConnectionString)
+    End Sub
+
+    <Fact>
+    Public Sub StartWithoutDatabaseOpensConfiguration()
+        TestStore.SaveConnection("null")
+        Dim config = Start()
+        Assert.IsType(Of quaneRex.noP_frmConfig)(config)
+        Assert.False(CType(config, quaneRex.noP_frmConfig).ImportXLSToolStripMenuItem.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub StartWithSavedConnectionOpensImport()
+        SaveConnection(TestStore.Password)
+        Assert.IsType(Of quaneRex.noP_frmImportXLS)(Start())
+    End Sub
+
+    <Fact>
+    Public Sub StartWithUnreachableDatabaseOpensConfiguration()
+        SaveConnection("wrong")
+        Assert.IsType(Of quaneRex.noP_frmConfig)(Start())
     End Sub
 End Class

@@ -52,6 +52,14 @@ Public Class TestStore
         quaneRex.My.MySettings.Default("cs") = cs
     End Sub
 
+    ''' <summary>The first value of the first row of a query on the store.</summary>
+    Public Function Scalar(ByVal sql As String) As Object
+        Using conn As New System.Data.SqlClient.SqlConnection(ConnectionString)
+            conn.Open()
+            Return New System.Data.SqlClient.SqlCommand(sql, conn).ExecuteScalar()
+        End Using
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         SaveConnection("null")
         standIn.Kill()
