@@ -40,9 +40,25 @@ Public Class StartupTests
     End Sub
 
     <Fact>
-    Public Sub StartWithSavedConnectionOpensImport()
+    Public Sub StartWithSavedConnectionReportsUsageAndOpensImport()
+        Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        free.Start()
+        Dim port As Integer = CType(free.LocalEndpoint, Net.IPEndPoint).Port
+        free.Stop()
+        Dim log As String = IO.Path.GetTempFileName()
+        Dim exe As String = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(StartupTests).Assembly.CodeBase).LocalPath), "..", "..", "..", "..", "stubs", "UsageService", "bin", "Debug", "net48", "UsageService.exe")
+        Dim usage = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" --port {1} --log ""{2}""", exe, port, log)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        usage.StandardOutput.ReadLine()
+        quaneRex.My.MySettings.Default("winNoPCommerceMaint_com_lanrerex_ws_Service1") = "http://127.0.0.1:" & port & "/wsinsert.asmx"
         SaveConnection(TestStore.Password)
-        Assert.IsType(Of quaneRex.noP_frmImportXLS)(Start())
+        Try
+            Assert.IsType(Of quaneRex.noP_frmImportXLS)(Start())
+            Dim report As String = IO.File.ReadAllLines(log).Single()
+            Assert.StartsWith("tmpProductname=QuaneRex Import tmpProductVersion=1.80 ", report)
+            Assert.Contains("tmpHostname=" & Environment.MachineName, report)
+        Finally
+            usage.Kill()
+        End Try
     End Sub
 
     <Fact>

@@ -1,0 +1,38 @@
+Imports System.Configuration
+
+Public Class ProductTests
+    Implements IClassFixture(Of TestStore)
+
+    Private ReadOnly store As TestStore
+
+    Public Sub New(ByVal store As TestStore)
+        Me.store = store
+        TestStore.SaveConnection(store.ConnectionString)
+    End Sub
+
+    <Fact>
+    Public Sub UnlicensedSearchBySkuAndCategory()
+        Dim id As Integer = CInt(store.Scalar("INSERT INTO Nop_Product (Name, ShortDescription, FullDescription, AdminComment, TemplateID, ShowOnHomePage, MetaKeywords, MetaDescription, MetaTitle, SEName, AllowCustomerReviews, AllowCustomerRatings, RatingSum, TotalRatingVotes, Published, Deleted, CreatedOn, UpdatedOn) " &
+            "VALUES (N'Lamp', N'', N'', N'', 1, 0, N'', N'', N'', N'', 1, 1, 0, 0, 1, 0, GETDATE(), GETDATE()); SELECT SCOPE_IDENTITY()"))
+        store.Scalar("INSERT INTO Nop_ProductVariant (ProductID, Name, SKU, Description, AdminComment, ManufacturerPartNumber, IsDownload, DownloadID, UnlimitedDownloads, MaxNumberOfDownloads, HasSampleDownload, SampleDownloadID, IsShipEnabled, IsFreeShipping, AdditionalShippingCharge, IsTaxExempt, TaxCategoryID, ManageInventory, StockQuantity, MinStockQuantity, LowStockActivityID, NotifyAdminForQuantityBelow, OrderMinimumQuantity, OrderMaximumQuantity, WarehouseID, DisableBuyButton, Price, OldPrice, Weight, Length, Width, Height, PictureID, Published, Deleted, DisplayOrder, CreatedOn, UpdatedOn, IsGiftCard, DownloadActivationType, HasUserAgreement, UserAgreementText, IsRecurring, CycleLength, CyclePeriod, TotalCycles, DisplayStockAvailability, ProductCost, CustomerEntersPrice, MinimumCustomerEnteredPrice, MaximumCustomerEnteredPrice, GiftCardType, DisplayStockQuantity, Backorders, CallForPrice) " &
+            "VALUES (" & id & ", N'', N'L-1', N'', N'', N'', 0, 0, 1, 10, 0, 0, 1, 0, 0, 0, 1, 0, 5, 0, 1, 1, 1, 100, 0, 0, 12.5, 0, 1, 1, 1, 1, 0, 1, 0, 1, GETDATE(), GETDATE(), 0, 1, 0, N'', 0, 1, 0, 1, 0, 0, 0, 0, 0, 0, 0, 0, 0)")
+        store.Scalar("INSERT INTO Nop_Product_Category_Mapping (ProductID, CategoryID, IsFeaturedProduct, DisplayOrder) VALUES (" & id & ", 3, 0, 0)")
+        Dim products As New quaneRex.clsProduct
+        Assert.Equal("Lamp", products.GetProductSelected("SKU", "l-1", False).Cast(Of quaneRex.dsProduct.Nop_ProductRow)().Single().Name)
+        Assert.Equal(id, products.GetProductSelected("Category", "3", False).Cast(Of quaneRex.dsProduct.Nop_ProductRow)().Single().ProductId)
+        Assert.Empty(products.GetProductSelected("Category", "1", False))
+    End Sub
+
+    <Fact>
+    Public Sub ConnectionStringEncryptsAndDecrypts()
+        Dim read = Function() ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None).ConnectionStrings.ConnectionStrings("quaneRex.My.MySettings.cs").ConnectionString
+        Dim conn As New quaneRex.clsConnStrings
+        conn.EncConnString()
+        Dim encrypted As String = read()
+        Assert.DoesNotContain("Data Source", encrypted)
+        conn.EncConnString()
+        Assert.Equal(encrypted, read())
+        conn.SetConnStrings()
+        Assert.Equal(store.ConnectionString, read())
+    End Sub
+End Class
