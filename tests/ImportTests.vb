@@ -15,7 +15,7 @@ Public Class ImportTests
 
     Public Shared ReadOnly Property DataFolder As String
         Get
-            Return Path.GetFullPath(Path.Combine(Path.GetDirectoryName(New Uri(GetType(ImportTests).Assembly.CodeBase).LocalPath), "..", "..", "..", "data"))
+            Return TestStore.RepoPath("tests", "data")
         End Get
     End Property
 

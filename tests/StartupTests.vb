@@ -12,13 +12,13 @@ Public Class StartupTests
         Dim startup As New quaneRex.frmStartup
         startup.Show()
         Assert.False(startup.Visible)
-        Dim shown = FormsCollection().Single()
+        Dim shown = ShownScreens().Single()
         startup.Close()
         shown.Close()
         Return shown
     End Function
 
-    Private Shared Function FormsCollection() As IEnumerable(Of Form)
+    Private Shared Function ShownScreens() As IEnumerable(Of Form)
         Return quaneRex.FormsCollection.Forms.OfType(Of Form)().Where(Function(f) f.Visible And Not TypeOf f Is quaneRex.frmStartup).ToList
     End Function
 
@@ -41,14 +41,9 @@ Public Class StartupTests
 
     <Fact>
     Public Sub StartWithSavedConnectionReportsUsageAndOpensImport()
-        Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        free.Start()
-        Dim port As Integer = CType(free.LocalEndpoint, Net.IPEndPoint).Port
-        free.Stop()
+        Dim port As Integer = TestStore.FreePort()
         Dim log As String = IO.Path.GetTempFileName()
-        Dim exe As String = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(StartupTests).Assembly.CodeBase).LocalPath), "..", "..", "..", "..", "stubs", "UsageService", "bin", "Debug", "net48", "UsageService.exe")
-        Dim usage = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" --port {1} --log ""{2}""", exe, port, log)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        usage.StandardOutput.ReadLine()
+        Dim usage = TestStore.StartStandIn("UsageService", String.Format("--port {0} --log ""{1}""", port, log))
         quaneRex.My.MySettings.Default("winNoPCommerceMaint_com_lanrerex_ws_Service1") = "http://127.0.0.1:" & port & "/wsinsert.asmx"
         SaveConnection(TestStore.Password)
         Try

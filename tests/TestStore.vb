@@ -20,14 +20,29 @@ Public Class TestStore
     Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), "quaneRexStore" & Guid.NewGuid.ToString("N"))
 
     Public Sub New()
+        Port = FreePort()
+        standIn = StartStandIn("SqlServer", String.Format("--port {0} --user {1} --password {2} --data ""{3}"" --catalog {4}", Port, User, Password, folder, Catalog))
+    End Sub
+
+    ''' <summary>A path below the checkout's root; the tests run from tests/bin/Debug/net48.</summary>
+    Public Shared Function RepoPath(ByVal ParamArray parts As String()) As String
+        Dim root As String = Path.Combine(Path.GetDirectoryName(New Uri(GetType(TestStore).Assembly.CodeBase).LocalPath), "..", "..", "..", "..")
+        Return Path.GetFullPath(Path.Combine(root, Path.Combine(parts)))
+    End Function
+
+    Public Shared Function FreePort() As Integer
         Dim free As New TcpListener(IPAddress.Loopback, 0)
         free.Start()
-        Port = CType(free.LocalEndpoint, IPEndPoint).Port
+        FreePort = CType(free.LocalEndpoint, IPEndPoint).Port
         free.Stop()
-        Dim exe As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(New Uri(GetType(TestStore).Assembly.CodeBase).LocalPath), "..", "..", "..", "..", "stubs", "SqlServer", "bin", "Debug", "net48", "SqlServer.exe"))
-        standIn = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" --port {1} --user {2} --password {3} --data ""{4}"" --catalog {5}", exe, Port, User, Password, folder, Catalog)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        standIn.StandardOutput.ReadLine()
-    End Sub
+    End Function
+
+    ''' <summary>Starts the stand-in stubs/name under mono and waits for the line it prints once it listens.</summary>
+    Public Shared Function StartStandIn(ByVal name As String, ByVal arguments As String) As Process
+        Dim exe As String = RepoPath("stubs", name, "bin", "Debug", "net48", name & ".exe")
+        StartStandIn = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        StartStandIn.StandardOutput.ReadLine()
+    End Function
 
     Public ReadOnly Property Server As String
         Get

@@ -115,8 +115,7 @@ Public Class Store
         s = Regex.Replace(s, "\bISNULL\s*\(", "IFNULL(", RegexOptions.IgnoreCase)
         If Regex.IsMatch(s, "^\s*CREATE\s+TABLE", RegexOptions.IgnoreCase) Then
             s = Regex.Replace(s, "\bint\s+IDENTITY\s*\(\s*\d+\s*,\s*\d+\s*\)\s+NOT\s+NULL\s+PRIMARY\s+KEY", "INTEGER PRIMARY KEY AUTOINCREMENT", RegexOptions.IgnoreCase)
-            s = Regex.Replace(s, "\bn?varchar\s*\(\s*max\s*\)", "ntext", RegexOptions.IgnoreCase)
-            s = Regex.Replace(s, "\bvarbinary\s*\(\s*max\s*\)", "image", RegexOptions.IgnoreCase)
+            s = Regex.Replace(s, "\bnvarchar\s*\(\s*max\s*\)", "ntext", RegexOptions.IgnoreCase)
             ' SQL Server's default collation compares text without regard to case.
             s = Regex.Replace(s, "\b(n?varchar\s*\(\s*\d+\s*\)|n?char\s*\(\s*\d+\s*\)|ntext|text)(?=[\s,)])", "$1 COLLATE NOCASE", RegexOptions.IgnoreCase)
         End If
@@ -140,7 +139,8 @@ Public Class Store
     Private Function Run(ByVal masked As String, ByVal literals As List(Of String), ByVal params As Dictionary(Of String, Object)) As StatementResult
         Dim sql As String = Regex.Replace(masked, ChrW(1) & "(\d+)" & ChrW(1), Function(x) literals(CInt(x.Groups(1).Value)))
         Dim result As New StatementResult
-        Select Case Regex.Match(masked, "^\s*\(?\s*(\w+)").Groups(1).Value.ToUpperInvariant
+        Dim verb As String = Regex.Match(masked, "^\s*\(?\s*(\w+)").Groups(1).Value.ToUpperInvariant
+        Select Case verb
             Case "INSERT" : result.Command = &HC3
             Case "DELETE" : result.Command = &HC4
             Case "UPDATE" : result.Command = &HC5
@@ -149,11 +149,8 @@ Public Class Store
         Using cmd As New SqliteCommand(sql, conn)
             For Each p As Match In Regex.Matches(masked, "@\w+")
                 Dim value As Object = Nothing
-                If params.TryGetValue(p.Value, value) AndAlso Not cmd.Parameters.Contains(p.Value) Then
-                    cmd.Parameters.Add(New SqliteParameter(p.Value, value))
-                ElseIf value Is Nothing AndAlso Not params.ContainsKey(p.Value) Then
-                    Throw New SqlError(137, "Must declare the scalar variable """ & p.Value & """.")
-                End If
+                If Not params.TryGetValue(p.Value, value) Then Throw New SqlError(137, "Must declare the scalar variable """ & p.Value & """.")
+                If Not cmd.Parameters.Contains(p.Value) Then cmd.Parameters.Add(New SqliteParameter(p.Value, value))
             Next
             Try
                 Using reader As SqliteDataReader = cmd.ExecuteReader()
@@ -176,7 +173,7 @@ Public Class Store
                     End If
                 End Using
             Catch ex As SqliteException When ex.Message.Contains("FOREIGN KEY")
-                Throw New SqlError(547, "The " & Regex.Match(masked, "^\s*(\w+)").Groups(1).Value.ToUpperInvariant & " statement conflicted with a FOREIGN KEY constraint. " & ex.Message)
+                Throw New SqlError(547, "The " & verb & " statement conflicted with a FOREIGN KEY constraint. " & ex.Message)
             Catch ex As SqliteException
                 Throw New SqlError(102, ex.Message.Replace("SQLite error", "").Trim)
             End Try
