@@ -1,16 +1,10 @@
 Imports System.IO
 
 Public Class ImportTests
-    Implements IClassFixture(Of TestStore)
-
-    Private ReadOnly store As TestStore
+    Inherits StoreTests
 
     Public Sub New(ByVal store As TestStore)
-        Me.store = store
-        TestStore.SaveConnection(store.ConnectionString)
-        ' The sheets name their images in /tmp/quaneRexImages.
-        Directory.CreateDirectory("/tmp/quaneRexImages")
-        File.Copy(Path.Combine(DataFolder, "images", "widget.jpg"), "/tmp/quaneRexImages/widget.jpg", True)
+        MyBase.New(store)
     End Sub
 
     Public Shared ReadOnly Property DataFolder As String
@@ -20,7 +14,10 @@ Public Class ImportTests
     End Property
 
     ''' <summary>Runs an import as the screen does (choose the file, Import) and returns the results list.</summary>
-    Private Function Import(ByVal sheet As String, ByVal runTest As Boolean, Optional ByRef status As String = Nothing) As List(Of String)
+    Public Shared Function Import(ByVal sheet As String, ByVal runTest As Boolean, Optional ByRef status As String = Nothing) As List(Of String)
+        ' The sheets name their images in /tmp/quaneRexImages.
+        Directory.CreateDirectory("/tmp/quaneRexImages")
+        File.Copy(Path.Combine(DataFolder, "images", "widget.jpg"), "/tmp/quaneRexImages/widget.jpg", True)
         Dim form As New quaneRex.noP_frmImportXLS
         form.Show()
         form.txtImport.Text = Path.Combine(DataFolder, sheet)

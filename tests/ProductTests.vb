@@ -1,13 +1,10 @@
 Imports System.Configuration
 
 Public Class ProductTests
-    Implements IClassFixture(Of TestStore)
-
-    Private ReadOnly store As TestStore
+    Inherits StoreTests
 
     Public Sub New(ByVal store As TestStore)
-        Me.store = store
-        TestStore.SaveConnection(store.ConnectionString)
+        MyBase.New(store)
     End Sub
 
     <Fact>

@@ -82,3 +82,53 @@ Public Class TestStore
         Directory.Delete(folder, True)
     End Sub
 End Class
+
+''' <summary>
+''' Answers the modal windows (message boxes, the About box) that a handler opens, in turn, and
+''' keeps their captions; OK once the given answers are used up.
+''' </summary>
+Public Class DialogAnswers
+    Implements IDisposable
+
+    Public ReadOnly Captions As New List(Of String)
+    Private ReadOnly answers As Queue(Of DialogResult)
+    Private WithEvents poll As New Timer With {.Interval = 50}
+
+    Public Sub New(ByVal ParamArray answers As DialogResult())
+        Me.answers = New Queue(Of DialogResult)(answers)
+        poll.Start()
+    End Sub
+
+    Private Sub poll_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles poll.Tick
+        For Each window As Form In Application.OpenForms
+            If window.Modal AndAlso window.Visible Then
+                Captions.Add(window.Text)
+                window.DialogResult = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
+                Exit For
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        poll.Dispose()
+    End Sub
+End Class
+
+Public Module UserInput
+    ''' <summary>Raises a control's event through its On method, as the control does on the user's click or edit.</summary>
+    Public Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
+        control.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+End Module
+
+''' <summary>Tests on a store of their own, with the program's connection saved to it.</summary>
+Public MustInherit Class StoreTests
+    Implements IClassFixture(Of TestStore)
+
+    Protected ReadOnly store As TestStore
+
+    Protected Sub New(ByVal store As TestStore)
+        Me.store = store
+        TestStore.SaveConnection(store.ConnectionString)
+    End Sub
+End Class

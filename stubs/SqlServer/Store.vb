@@ -32,11 +32,22 @@ Public Class LenFunction
     End Function
 End Class
 
+' SQL Server's GETDATE: the local time at datetime's precision (1/300 s), so that it reads back as stored.
+<SqliteFunction(Name:="GETDATE", Arguments:=0, FuncType:=FunctionType.Scalar)>
+Public Class GetDateFunction
+    Inherits SqliteFunction
+    Public Overrides Function Invoke(ByVal args As Object()) As Object
+        Dim t As Date = Now
+        Return t.Date.AddMilliseconds(Math.Round(Math.Round(t.TimeOfDay.TotalMilliseconds * 0.3) / 0.3)).ToString(Store.DateFormat, CultureInfo.InvariantCulture)
+    End Function
+End Class
+
 Public Class Store
     Public Const DateFormat As String = "yyyy-MM-dd HH:mm:ss.fff"
 
     Public Shared Sub Setup()
         SqliteFunction.RegisterFunction(GetType(LenFunction))
+        SqliteFunction.RegisterFunction(GetType(GetDateFunction))
     End Sub
 
     Public Shared Function CatalogPath(ByVal name As String) As String
@@ -111,7 +122,6 @@ Public Class Store
 
     Private Shared Function Translate(ByVal s As String) As String
         s = Regex.Replace(s, "\bSCOPE_IDENTITY\s*\(\s*\)", "last_insert_rowid()", RegexOptions.IgnoreCase)
-        s = Regex.Replace(s, "\bGETDATE\s*\(\s*\)", "strftime('%Y-%m-%d %H:%M:%f','now','localtime')", RegexOptions.IgnoreCase)
         s = Regex.Replace(s, "\bISNULL\s*\(", "IFNULL(", RegexOptions.IgnoreCase)
         If Regex.IsMatch(s, "^\s*CREATE\s+TABLE", RegexOptions.IgnoreCase) Then
             s = Regex.Replace(s, "\bint\s+IDENTITY\s*\(\s*\d+\s*,\s*\d+\s*\)\s+NOT\s+NULL\s+PRIMARY\s+KEY", "INTEGER PRIMARY KEY AUTOINCREMENT", RegexOptions.IgnoreCase)
