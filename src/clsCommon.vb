@@ -79,21 +79,21 @@ Public Class clsCommon
     End Function
 
     Public Function DefaultTo10000(ByRef value As Object) As Integer
-        If Not IsNumeric(value) Then
-            value = 0
-        End If
         If value Is Nothing OrElse value.Equals(DBNull.Value) Then
             Return 10000
+        End If
+        If Not IsNumeric(value) Then
+            value = 0
         End If
         Return value
     End Function
 
     Public Function DefaultTo1(ByRef value As Object) As Integer
-        If Not IsNumeric(value) Then
-            value = 0
-        End If
         If value Is Nothing OrElse value.Equals(DBNull.Value) Then
             Return 1
+        End If
+        If Not IsNumeric(value) Then
+            value = 0
         End If
         Return value
     End Function

@@ -52,6 +52,8 @@ Public Class ImportTests
         Assert.Contains("W-001 Category Map was Created for Category 3", lines)
         Assert.Equal(2, CInt(store.Scalar("SELECT COUNT(*) FROM Nop_Product")))
         Assert.Equal(9.99D, CDec(store.Scalar("SELECT Price FROM Nop_ProductVariant WHERE SKU = 'W-001'")))
+        ' The Gadget row leaves StockQuantity and the order quantities blank.
+        Assert.Equal("10000 1 10000", String.Join(" ", {"StockQuantity", "OrderMinimumQuantity", "OrderMaximumQuantity"}.Select(Function(c) store.Scalar("SELECT " & c & " FROM Nop_ProductVariant WHERE SKU = 'G-001'"))))
         Dim id As Integer = CInt(store.Scalar("SELECT ProductID FROM Nop_ProductVariant WHERE SKU = 'W-001'"))
         Assert.Equal(2, CInt(store.Scalar("SELECT COUNT(*) FROM Nop_Product_Category_Mapping WHERE ProductID = " & id)))
         Assert.Equal(2, CInt(store.Scalar("SELECT ManufacturerID FROM Nop_Product_Manufacturer_Mapping WHERE ProductID = " & id)))
