@@ -44,7 +44,7 @@ Public Class clsProduct
             End If
         ElseIf tmpSelectedCriteria = "Manufacturer" Then
             If bLicensed Then
-                dt2 = ta.GetDataByManufacturer(False, CInt(tmpCriteria))
+                dt2 = ta.GetDataByManufacturer(chkDeletedOnly, CInt(tmpCriteria))
             Else
                 dt2 = ta.GetDataByManufacturerNL(CInt(tmpCriteria), chkDeletedOnly)
             End If
