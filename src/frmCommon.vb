@@ -256,10 +256,11 @@ Public Class frmCommon
                     clsProdVariant.DeleteAll()
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "Problem deleting product variants", Windows.Forms.MessageBoxButtons.OK)
+                    Exit Sub
 
                 End Try
 
-                ' This block runs whether or not the variant delete succeeded. Its confirmation
+                ' This block runs only if the variant delete succeeded. Its confirmation
                 ' message is shown only if the product delete itself did not throw.
                 Try
 
