@@ -56,7 +56,8 @@ Public Class frmMaintManufacturers
     ''' <summary>
     ''' Saves on every row change, so edits reach the database without pressing Save.
     ''' </summary>
-    Private Sub dgmanufacturer_RowLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgmanufacturer.RowLeave
+    Private Sub dgmanufacturer_RowLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgmanufacturer.RowLeave, dgmanufacturer.RowValidated
+        bsSetting.EndEdit()
         taSetting.Update(tblSetting)
     End Sub
 
