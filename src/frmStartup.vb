@@ -1,6 +1,7 @@
 Imports System.Configuration
 Imports System.Net
 Public Class frmStartup
+    Private splashForm As frmSplash
     Private Sub frmStartup_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         FormsCollection.Forms.Remove(Me)
     End Sub
@@ -9,6 +10,7 @@ Public Class frmStartup
         Application.EnableVisualStyles()
 
         Dim splash As New frmSplash
+        splashForm = splash
         splash.StartPosition = FormStartPosition.CenterScreen
         splash.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedToolWindow
         splash.Show()
@@ -80,14 +82,17 @@ Public Class frmStartup
             oConn.ConnectionString = nopconnection
 
             ' Opening and closing at once only tests that the server is reachable. Any exception
-            ' here, including one from LoadBooter, sends the user to the config form.
+            ' here, other than one from LoadBooter, sends the user to the config form.
             Try
                 oConn.Open()
                 oConn.Close()
                 splash.lblSplash.Text = " Database Connection Successful"
                 splash.lblSplash.Refresh()
                 DoDelay(500)
-                LoadBooter()
+                Try
+                    LoadBooter()
+                Catch ex As Exception
+                End Try
 
                 Fadeout()
                 splash.Close()
@@ -114,16 +119,16 @@ Public Class frmStartup
         System.Threading.Thread.Sleep(a)
     End Sub
     ''' <summary>
-    ''' Steps the opacity of the default frmSplash instance from 0.01 up to 1.00, one hundredth per
+    ''' Steps the opacity of the shown splash from 1.00 down to 0.01, one hundredth per
     ''' pass.
     ''' </summary>
     Sub Fadeout()
 
         Dim intOpac As Integer
 
-        For intOpac = 1 To 100
-            frmSplash.Opacity = intOpac / 100
-            frmSplash.Refresh()
+        For intOpac = 100 To 1 Step -1
+            splashForm.Opacity = intOpac / 100
+            splashForm.Refresh()
         Next
 
     End Sub
@@ -150,8 +155,8 @@ Public Class frmStartup
         Dim aOSDetail As String = System.Environment.OSVersion.ToString
         Dim aLicKey As String = ""
         aUsr = System.Environment.MachineName.ToString
-        ' Throws if the machine name cannot be resolved or has no address. That exception escapes
-        ' to the Try in Load.
+        ' Throws if the machine name cannot be resolved or has no address. Load ignores that
+        ' exception.
         aIP = Dns.GetHostByName(aUsr).AddressList(0).ToString
         aDomain = System.Environment.UserDomainName
         Dim aProdName As String = "QuaneRex Import"
