@@ -212,7 +212,7 @@ Public Class noP_Categories
                 'cut off the last ( and the following ID=##)
                 idstring_startpos = InStrRev(b, "(")
                 'remove everything after "(" position
-                b = Mid(b, 1, idstring_startpos - 1)
+                If idstring_startpos > 0 Then b = Mid(b, 1, idstring_startpos - 1)
             End If
 
 
@@ -283,6 +283,7 @@ Public Class noP_Categories
 
             Try
 
+                If catID = 0 Then Return
                 Dim _child As New TreeNode
                 _child.NodeFont = New Font("Arial", 8, FontStyle.Regular)
                 _child.Text = String.Empty

@@ -63,6 +63,9 @@ Public Class CategoryTests
         Assert.Equal("Kids (Boys)", store.Scalar("SELECT Name FROM Nop_Category WHERE CategoryID = " & id))
         form.btnRefresh.PerformClick()
         Assert.Equal("Kids (Boys) (ID=" & id & ") ", Node(form, id).Text)
+        ' "ID=" without a bracket is kept as typed.
+        Raise(form.tvCat, "OnAfterLabelEdit", New NodeLabelEditEventArgs(Node(form, id), "Valve ID=2"))
+        Assert.Equal("Valve ID=2", store.Scalar("SELECT Name FROM Nop_Category WHERE CategoryID = " & id))
         form.Close()
     End Sub
 
