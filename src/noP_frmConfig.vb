@@ -131,7 +131,9 @@ Public Class noP_frmConfig
     End Sub
 
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
         txtLocalImages.Text = FolderBrowserDialog1.SelectedPath
         SetAppConfig("LocalImagesFolder", txtLocalImages.Text)
     End Sub
@@ -213,15 +215,20 @@ Public Class noP_frmConfig
 
     End Sub
 
+    Private Sub ConnectionFields_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtServerName.TextChanged, txtDBName.TextChanged, txtUserName.TextChanged, txtPassword.TextChanged, rbSQL.CheckedChanged
+        btnSet.Enabled = False
+    End Sub
+
     Private Sub TabPage2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage2.Enter
 
     End Sub
 
     ''' <summary>
     ''' CheckedChanged fires when this button is cleared as well as when it is checked, so this body
-    ''' also runs when the other button is chosen.
+    ''' returns early unless this button is checked.
     ''' </summary>
     Private Sub rbSQL_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbSQL.CheckedChanged
+        If Not rbSQL.Checked Then Exit Sub
         'windows
         txtWinAuthUserName.Enabled = False
         rbWindows.Checked = False
@@ -231,6 +238,7 @@ Public Class noP_frmConfig
     End Sub
 
     Private Sub rbWindows_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbWindows.CheckedChanged
+        If Not rbWindows.Checked Then Exit Sub
         'sql
         txtUserName.Enabled = False
         txtPassword.Enabled = False

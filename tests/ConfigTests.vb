@@ -26,6 +26,9 @@ Public Class ConfigTests
         Assert.True(config.lblerr.Text.StartsWith("TEST COMPLETE!"), config.lblerr.Text)
         Assert.True(config.btnSet.Enabled)
         Assert.Equal(TestStore.Catalog, quaneRex.My.Settings.DatabaseName)
+        ' A changed field must be tested again before Save.
+        config.txtServerName.Text = "elsewhere"
+        Assert.False(config.btnSet.Enabled)
     End Sub
 
     <Fact>
@@ -40,6 +43,17 @@ Public Class ConfigTests
     Public Sub TestWithoutAuthenticationTypeAsksForOne()
         Dim config = TestConnection(TestStore.Password, False)
         Assert.Equal("Please select an authentication type", config.lblerr.Text)
+    End Sub
+
+    <Fact>
+    Public Sub WindowsAuthenticationReplacesSql()
+        Dim config As New quaneRex.noP_frmConfig
+        config.Show()
+        config.rbSQL.Checked = True
+        config.rbWindows.Checked = True
+        Assert.True(config.rbWindows.Checked)
+        Assert.False(config.txtUserName.Enabled)
+        config.Close()
     End Sub
 
     <Fact>
