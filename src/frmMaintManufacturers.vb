@@ -1,30 +1,30 @@
 Public Class frmMaintManufacturers
-    Dim bsSetting As New BindingSource
+    Dim bsManufacturer As New BindingSource
     ''' <summary>
-    ''' Declared above tblSetting because field initializers run in order and tblSetting's uses this
-    ''' adapter.
+    ''' Declared above tblManufacturer because field initializers run in order and
+    ''' tblManufacturer's uses this adapter.
     ''' </summary>
-    Dim taSetting As New dsValuesTableAdapters.Nop_ManufacturerTableAdapter
+    Dim taManufacturer As New dsValuesTableAdapters.Nop_ManufacturerTableAdapter
     ''' <summary>
     ''' Read once, when the form is constructed. The grid edits this table in place, and Update
     ''' writes its pending changes back.
     ''' </summary>
-    Dim tblSetting As dsValues.Nop_ManufacturerDataTable = taSetting.GetData()
+    Dim tblManufacturer As dsValues.Nop_ManufacturerDataTable = taManufacturer.GetData()
 
     Dim clsconn As New clsConnStrings
 
-    Private Sub noP_MaintValueTables_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub frmMaintManufacturers_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         FormsCollection.Forms.Remove(Me)
     End Sub
 
-    Private Sub noP_MaintValueTables_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMaintManufacturers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FormsCollection.Forms.Add(Me)
-        Call BindSettings()
+        Call BindManufacturers()
     End Sub
 
-    Sub BindSettings()
-        bsSetting.DataSource = tblSetting
-        dgmanufacturer.DataSource = bsSetting
+    Sub BindManufacturers()
+        bsManufacturer.DataSource = tblManufacturer
+        dgmanufacturer.DataSource = bsManufacturer
     End Sub
 
     ''' <summary>
@@ -57,11 +57,11 @@ Public Class frmMaintManufacturers
     ''' Saves on every row change, so edits reach the database without pressing Save.
     ''' </summary>
     Private Sub dgmanufacturer_RowLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgmanufacturer.RowLeave, dgmanufacturer.RowValidated
-        bsSetting.EndEdit()
-        taSetting.Update(tblSetting)
+        bsManufacturer.EndEdit()
+        taManufacturer.Update(tblManufacturer)
     End Sub
 
     Private Sub btnProductTemplate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProductTemplate.Click
-        taSetting.Update(tblSetting)
+        taManufacturer.Update(tblManufacturer)
     End Sub
 End Class
