@@ -34,14 +34,12 @@ Public Class noP_Categories
         Dim addChildMenuItem As New ToolStripMenuItem
         addChildMenuItem.Text = "Add Subcategory"
 
-        Dim RenMenuItem As New ToolStripMenuItem
-        RenMenuItem.Text = "Delete"
-
-        Dim partsMenuItem As New ToolStripMenuItem
+        Dim deleteMenuItem As New ToolStripMenuItem
+        deleteMenuItem.Text = "Delete"
 
         ' ItemClicked handlers match items by their Text, so these strings must stay identical to
         ' the ones compared there.
-        docMenu.Items.AddRange(New ToolStripMenuItem() {addChildMenuItem, RenMenuItem})
+        docMenu.Items.AddRange(New ToolStripMenuItem() {addChildMenuItem, deleteMenuItem})
 
 
     End Sub
