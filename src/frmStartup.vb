@@ -146,7 +146,7 @@ Public Class frmStartup
     ''' used.
     ''' </summary>
     Sub LoadBooter()
-        Dim autoit As New com.lanrerex.ws.Service1
+        Dim usageService As New com.lanrerex.ws.Service1
         Dim aState As Boolean
         Dim aUsr As String
         Dim aIP As String
@@ -173,7 +173,7 @@ Public Class frmStartup
         End If
         ' Service failures are ignored, so startup goes on without a report.
         Try
-            aState = autoit.InsertToBoot(aProdName, aVer, aIP, aUsr, aDomain, xTestVerAgainst, aOSDetail, aFree)
+            aState = usageService.InsertToBoot(aProdName, aVer, aIP, aUsr, aDomain, xTestVerAgainst, aOSDetail, aFree)
         Catch ex As Exception
         End Try
     End Sub

@@ -45,7 +45,7 @@ Public Class noP_frmConfig
             ds = New DataSet
             ' Fill opens and closes the connection itself. Any connect or query error lands in the
             ' Catch below.
-            dat.Fill(ds, "SackFace")
+            dat.Fill(ds, "Nop_Setting")
             ' If several rows match, only the last row's Value is kept. If none match, d stays ""
             ' and the version check fails.
             For Each dr In ds.Tables(0).Rows
