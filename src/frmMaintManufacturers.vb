@@ -55,6 +55,8 @@ Public Class frmMaintManufacturers
 
     ''' <summary>
     ''' Saves on every row change, so edits reach the database without pressing Save.
+    ''' RowValidated comes after the grid has pushed the row's cell values; Mono never raises it, and
+    ''' its RowLeave already finds the row committed.
     ''' </summary>
     Private Sub dgmanufacturer_RowLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgmanufacturer.RowLeave, dgmanufacturer.RowValidated
         bsManufacturer.EndEdit()
