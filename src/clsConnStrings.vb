@@ -26,19 +26,16 @@ Public Class clsConnStrings
         Else
             decConnString = connString
         End If
-        ' This writes the plain string back to the config file on disk.
-        config.ConnectionStrings.ConnectionStrings("quaneRex.My.MySettings.cs").ConnectionString = decConnString
-        config.Save(ConfigurationSaveMode.Modified)
-        ' Without this refresh, ConfigurationManager keeps serving the cached section, which still
-        ' holds the old value.
-        ConfigurationManager.RefreshSection(config.ConnectionStrings.SectionInformation.SectionName)
+        ' The plain string goes to the cs setting that the adapters read, in memory only; the config
+        ' file on disk keeps the encrypted one.
+        My.Settings("cs") = decConnString
     End Sub
 
     Public Sub EncConnString()
         Dim config As Configuration = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None)
         Dim connString As String = config.ConnectionStrings.ConnectionStrings("quaneRex.My.MySettings.cs").ConnectionString
         Dim encStr As String = ""
-        ' This is the inverse of SetConnStrings. Only a string that contains "Data Source" is
+        ' SetConnStrings decrypts what this writes. Only a string that contains "Data Source" is
         ' encrypted, so running it twice does not encrypt twice.
         If InStr(connString, "Data Source", CompareMethod.Text) Then
             encStr = r.strEncrypt(connString)
@@ -51,7 +48,8 @@ Public Class clsConnStrings
     End Sub
 
     ''' <summary>
-    ''' Sets the same connection string on an adapter for every table and view in the five DataSets.
+    ''' Sets the cs setting, which each adapter made after this reads, and the same connection string
+    ''' on an adapter for every table and view in the five DataSets.
     ''' </summary>
     Public Sub ResetAllAdapters(ByVal cs As String)
         Dim taManufacturer As New dsProductTableAdapters.Nop_ManufacturerTableAdapter
@@ -79,6 +77,7 @@ Public Class clsConnStrings
         Dim taTemplate As New dsValuesTableAdapters.Nop_ProductTemplateTableAdapter
         Dim taPrdType As New dsValuesTableAdapters.Nop_ProductTypeTableAdapter
 
+        My.Settings("cs") = cs
         taManufacturer.Connection.ConnectionString = cs
         taPicture.Connection.ConnectionString = cs
         taProductPicture.Connection.ConnectionString = cs

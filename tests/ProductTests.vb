@@ -29,7 +29,13 @@ Public Class ProductTests
         Assert.DoesNotContain("Data Source", encrypted)
         conn.EncConnString()
         Assert.Equal(encrypted, read())
+        ' Adapters made after a reset use the new string.
+        conn.ResetAllAdapters("Data Source=elsewhere;Initial Catalog=shop;")
+        Assert.Equal("Data Source=elsewhere;Initial Catalog=shop;", New quaneRex.dsCatTableAdapters.Nop_CategoryTableAdapter().Connection.ConnectionString)
+        ' The decrypted string is used in memory; the file keeps the encrypted one.
         conn.SetConnStrings()
-        Assert.Equal(store.ConnectionString, read())
+        Assert.Equal(store.ConnectionString, New quaneRex.dsCatTableAdapters.Nop_CategoryTableAdapter().Connection.ConnectionString)
+        Assert.Equal(encrypted, read())
+        TestStore.SaveConnection(store.ConnectionString)
     End Sub
 End Class
