@@ -18,6 +18,10 @@ Public Class ProductTests
         Assert.Equal("Lamp", products.GetProductSelected("SKU", "l-1", False).Cast(Of quaneRex.dsProduct.Nop_ProductRow)().Single().Name)
         Assert.Equal(id, products.GetProductSelected("Category", "3", False).Cast(Of quaneRex.dsProduct.Nop_ProductRow)().Single().ProductId)
         Assert.Empty(products.GetProductSelected("Category", "1", False))
+        Dim variants As New quaneRex.dsProductTableAdapters.Nop_ProductVariantTableAdapter
+        variants.InsertQuery(id, "", "L-2", "", "", "", False, 0, True, 10, False, 0, True, False, 0D, False, 1, False, 5, 0, 1, 1, 1, 100, 0, False, 14D, 0D, 1.0, 1D, 1D, 1D, 0, Nothing, Nothing, True, False, 2, Now, Now,
+                             False, Nothing, 1, False, "", False, 1, 0, 1, False, 0D, False, 0D, 0D)
+        Assert.Equal(14D, CDec(store.Scalar("SELECT Price FROM Nop_ProductVariant WHERE SKU = 'L-2'")))
     End Sub
 
     <Fact>

@@ -286,7 +286,7 @@ Namespace dsProductTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overridable Overloads Function InsertQuery(ByVal ProductID As Integer, ByVal Name As String, ByVal SKU As String, ByVal Description As String, ByVal AdminComment As String, ByVal ManufacturerPartNumber As String, ByVal IsDownload As Boolean, ByVal DownloadID As Integer, ByVal UnlimitedDownloads As Boolean, ByVal MaxNumberOfDownloads As Integer, ByVal HasSampleDownload As Boolean, ByVal SampleDownloadID As Integer, ByVal IsShipEnabled As Boolean, ByVal IsFreeShipping As Boolean, ByVal AdditionalShippingCharge As Decimal, ByVal IsTaxExempt As Boolean, ByVal TaxCategoryID As Integer, ByVal ManageInventory As Boolean, ByVal StockQuantity As Integer, ByVal MinStockQuantity As Integer, ByVal LowStockActivityID As Integer, ByVal NotifyAdminForQuantityBelow As Integer, ByVal OrderMinimumQuantity As Integer, ByVal OrderMaximumQuantity As Integer, ByVal WarehouseID As Integer, ByVal DisableBuyButton As Boolean, ByVal Price As Decimal, ByVal OldPrice As Decimal, ByVal Weight As Double, ByVal Length As Decimal, ByVal Width As Decimal, ByVal Height As Decimal, ByVal PictureID As Integer, ByVal AvailableStartDateTime As Global.System.Nullable(Of Date), ByVal AvailableEndDateTime As Global.System.Nullable(Of Date), ByVal Published As Boolean, ByVal Deleted As Boolean, ByVal DisplayOrder As Integer, ByVal CreatedOn As Date, ByVal UpdatedOn As Date) As Object
+        Public Overridable Overloads Function InsertQuery(ByVal ProductID As Integer, ByVal Name As String, ByVal SKU As String, ByVal Description As String, ByVal AdminComment As String, ByVal ManufacturerPartNumber As String, ByVal IsDownload As Boolean, ByVal DownloadID As Integer, ByVal UnlimitedDownloads As Boolean, ByVal MaxNumberOfDownloads As Integer, ByVal HasSampleDownload As Boolean, ByVal SampleDownloadID As Integer, ByVal IsShipEnabled As Boolean, ByVal IsFreeShipping As Boolean, ByVal AdditionalShippingCharge As Decimal, ByVal IsTaxExempt As Boolean, ByVal TaxCategoryID As Integer, ByVal ManageInventory As Boolean, ByVal StockQuantity As Integer, ByVal MinStockQuantity As Integer, ByVal LowStockActivityID As Integer, ByVal NotifyAdminForQuantityBelow As Integer, ByVal OrderMinimumQuantity As Integer, ByVal OrderMaximumQuantity As Integer, ByVal WarehouseID As Integer, ByVal DisableBuyButton As Boolean, ByVal Price As Decimal, ByVal OldPrice As Decimal, ByVal Weight As Double, ByVal Length As Decimal, ByVal Width As Decimal, ByVal Height As Decimal, ByVal PictureID As Integer, ByVal AvailableStartDateTime As Global.System.Nullable(Of Date), ByVal AvailableEndDateTime As Global.System.Nullable(Of Date), ByVal Published As Boolean, ByVal Deleted As Boolean, ByVal DisplayOrder As Integer, ByVal CreatedOn As Date, ByVal UpdatedOn As Date, ByVal IsGiftCard As Boolean, ByVal DownloadExpirationDays As Global.System.Nullable(Of Integer), ByVal DownloadActivationType As Integer, ByVal HasUserAgreement As Boolean, ByVal UserAgreementText As String, ByVal IsRecurring As Boolean, ByVal CycleLength As Integer, ByVal CyclePeriod As Integer, ByVal TotalCycles As Integer, ByVal DisplayStockAvailability As Boolean, ByVal ProductCost As Decimal, ByVal CustomerEntersPrice As Boolean, ByVal MinimumCustomerEnteredPrice As Decimal, ByVal MaximumCustomerEnteredPrice As Decimal) As Object
             Dim command As Global.System.Data.SqlClient.SqlCommand = Me.CommandCollection(8)
             command.Parameters(0).Value = CType(ProductID,Integer)
             If (Name Is Nothing) Then
@@ -356,6 +356,28 @@ Namespace dsProductTableAdapters
             command.Parameters(37).Value = CType(DisplayOrder,Integer)
             command.Parameters(38).Value = CType(CreatedOn,Date)
             command.Parameters(39).Value = CType(UpdatedOn,Date)
+            command.Parameters(40).Value = CType(IsGiftCard,Boolean)
+            If (DownloadExpirationDays.HasValue = true) Then
+                command.Parameters(41).Value = CType(DownloadExpirationDays.Value,Integer)
+            Else
+                command.Parameters(41).Value = Global.System.DBNull.Value
+            End If
+            command.Parameters(42).Value = CType(DownloadActivationType,Integer)
+            command.Parameters(43).Value = CType(HasUserAgreement,Boolean)
+            If (UserAgreementText Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("UserAgreementText")
+            Else
+                command.Parameters(44).Value = CType(UserAgreementText,String)
+            End If
+            command.Parameters(45).Value = CType(IsRecurring,Boolean)
+            command.Parameters(46).Value = CType(CycleLength,Integer)
+            command.Parameters(47).Value = CType(CyclePeriod,Integer)
+            command.Parameters(48).Value = CType(TotalCycles,Integer)
+            command.Parameters(49).Value = CType(DisplayStockAvailability,Boolean)
+            command.Parameters(50).Value = CType(ProductCost,Decimal)
+            command.Parameters(51).Value = CType(CustomerEntersPrice,Boolean)
+            command.Parameters(52).Value = CType(MinimumCustomerEnteredPrice,Decimal)
+            command.Parameters(53).Value = CType(MaximumCustomerEnteredPrice,Decimal)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then

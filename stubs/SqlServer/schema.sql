@@ -125,10 +125,11 @@ CREATE TABLE [Nop_ProductVariant] (
     [Price] money NOT NULL,
     [OldPrice] money NOT NULL,
     [Weight] decimal(18, 4) NOT NULL,
-    [GiftCardType] int NOT NULL,
-    [DisplayStockQuantity] bit NOT NULL,
-    [Backorders] int NOT NULL,
-    [CallForPrice] bit NOT NULL,
+    -- The variant adapter's InsertQuery names no value for these four; the store's defaults fill them.
+    [GiftCardType] int NOT NULL DEFAULT 0,
+    [DisplayStockQuantity] bit NOT NULL DEFAULT 0,
+    [Backorders] int NOT NULL DEFAULT 0,
+    [CallForPrice] bit NOT NULL DEFAULT 0,
     CONSTRAINT [FK_Nop_ProductVariant_Nop_Product_ProductID] FOREIGN KEY ([ProductID]) REFERENCES [Nop_Product] ([ProductId])
 );
 
