@@ -129,6 +129,7 @@ Public Class noP_frmImportXLS
     Dim isLicensed As Boolean = False
     Dim objProduct As New clsProduct
     Dim objStreamWriter As System.IO.StreamWriter
+    Dim objConn As OleDbConnection
     Private WithEvents backgroundWorker1 As System.ComponentModel.BackgroundWorker
 
     ''' <summary>
@@ -213,10 +214,16 @@ Public Class noP_frmImportXLS
         Try
             If (Not demoThread Is Nothing) Then
                 demoThread.Abort()
+                ' Once the aborted run has stopped, its sheet connection and log are closed, so
+                ' the new run can replace the log.
+                demoThread.Join()
+                objConn.Close()
+                objStreamWriter.Close()
                 demoThread = Nothing
             End If
         Catch ex As Exception
         End Try
+        SmoothProgressBar1.Value = 0
         Try
             demoThread = New System.Threading.Thread(New System.Threading.ThreadStart(AddressOf Me.DoAddUpdate))
             demoThread.Start()
@@ -293,10 +300,7 @@ Public Class noP_frmImportXLS
              " LowStockActivityID,	NotifyAdminForQuantityBelow, BackOrders, 	OrderMinimumQuantity,	OrderMaximumQuantity,	DisableBuyButton,	CallForPrice, Price,	OldPrice,	 ProductCost, CustomerEntersPrice, MinimumCustomerEnteredPrice, MaximumCustomerEnteredPrice, Weight,	Length,	Width,	Height	, CreatedOn   " & _
               "   from [Products$] where Len(name)>0"
         'Create connection object by using the preceding connection string.
-        Dim objConn As New OleDbConnection(ConnStr)
-
-        'Open connection with the database.
-        objConn.Open()
+        objConn = New OleDbConnection(ConnStr)
 
         ' The list is cleared through the marshalling helper because this runs on the worker
         ' thread.
@@ -305,8 +309,8 @@ Public Class noP_frmImportXLS
         'Start retrieving excel data fields and validate.
         blnProceed = True
         Dim tmpSQL As String = ""
-        ' Declared outside the row loop, so an ID handed back for one row stays here until the
-        ' next Insert or Update call replaces it.
+        ' Emptied before each row's Insert or Update, so a failed insert leaves no ID, not the
+        ' previous row's.
         Dim tmpProductID As String = ""
         Dim Row As DataRow
         Dim tbl As DataTable
@@ -320,13 +324,15 @@ Public Class noP_frmImportXLS
         ' Populate the datatable with excel data to check for additional validation 
         Dim objAdapter1 As OleDbDataAdapter
 
-        ' A fill failure exits before the results file is touched, so the previous run's log stays
-        ' in place.
+        ' An open or fill failure exits before the results file is touched, so the previous run's
+        ' log stays in place.
         Try
+            'Open connection with the database.
+            objConn.Open()
             objAdapter1 = New OleDbDataAdapter(Query, objConn)
             objAdapter1.Fill(objDatatable)
         Catch ex As Exception
-            Label1.text = "Problem with the file!  Please open the excel file and make sure the sheet has headers and is named 'Products'.  Note this is case sensitive.   Error is " & ex.Message
+            Me.Invoke(New SetTextCallback(AddressOf SetText), New Object() {"Problem with the file!  Please open the excel file and make sure the sheet has headers and is named 'Products'.  Note this is case sensitive.   Error is " & ex.Message})
             objConn.Close()
             Exit Sub
         end try
@@ -348,9 +354,9 @@ Public Class noP_frmImportXLS
         ' A licensed run sizes the bar to the row count. An unlicensed run is capped, so the bar
         ' is sized to 50.
         if islicensed then
-        SmoothProgressBar1.Maximum = objDs.Tables(0).Rows.Count
+        Me.Invoke(New MethodInvoker(Sub() SmoothProgressBar1.Maximum = objDs.Tables(0).Rows.Count))
         Else
-            SmoothProgressBar1.Maximum = 50
+            Me.Invoke(New MethodInvoker(Sub() SmoothProgressBar1.Maximum = 50))
             End If
         For Each tbl In objDs.Tables
             For Each Row In tbl.Rows
@@ -361,7 +367,9 @@ Public Class noP_frmImportXLS
                     strpnf = ""
                     ' Each column goes through a clsCommon helper chosen per field, so a blank
                     ' cell takes that helper's value instead of failing the row. Only Price, SKU
-                    ' and Name can stop a row.
+                    ' and Name can stop a row, or a cell that its helper can't convert, such as
+                    ' "yes" in a True/False column.
+                    Try
                     tmpName = clscom.replNulls(Row("Name"))
                     tmpShortDescription = clscom.replNulls(Row("ShortDescription"))
                     tmpFullDescription = clscom.replNulls(Row("FullDescription"))
@@ -469,6 +477,13 @@ Public Class noP_frmImportXLS
                         AddToListview(tmpSQL)
                         blnProceed = False
                     End If
+                    Catch ex As Exception
+                        tmpSQL = "Exception: " & ex.Message & " Name =" & tmpName
+                        intTotExcept = intTotExcept + 1
+                        objStreamWriter.WriteLine(tmpSQL)
+                        AddToListview(tmpSQL)
+                        blnProceed = False
+                    End Try
 
                     ' Skip the database work for the current record if an exception happened for any validation listed above.
                     If Not blnProceed Then
@@ -494,6 +509,7 @@ Public Class noP_frmImportXLS
                 Else
                     blnInsert = False
                 End If
+                tmpProductID = ""
                 If blnInsert Then
                     InsertProduct(tmpProductID)
                 Else
@@ -525,7 +541,7 @@ Public Class noP_frmImportXLS
                         Exit For
                     End If
                     End If
-                    SmoothProgressBar1.Value = SmoothProgressBar1.Value + 1
+                    Me.Invoke(New MethodInvoker(Sub() SmoothProgressBar1.Value = SmoothProgressBar1.Value + 1))
                     ' Shows the number of the row about to be read, one past the rows already
                     ' counted.
                     Dim t As String = "Processing Line " & (intTotTotals + 1)
@@ -540,8 +556,8 @@ Public Class noP_frmImportXLS
         Next
         ' The bar is reset to the actual count so it ends full when the cap or the error limit
         ' stopped the loop early.
-        SmoothProgressBar1.Maximum = intTotTotals
-        SmoothProgressBar1.Value = intTotTotals
+        Me.Invoke(New MethodInvoker(Sub() SmoothProgressBar1.Maximum = intTotTotals))
+        Me.Invoke(New MethodInvoker(Sub() SmoothProgressBar1.Value = intTotTotals))
         AddToListview("---------------------------------------")
 
             AddToListView("Total Inserts =" & intTotInserts)
@@ -759,6 +775,8 @@ Public Class noP_frmImportXLS
                                     objStreamWriter.WriteLine(st1)
                                     AddToListview(st1)
                                 Catch ex As Exception
+                                    ' Reported below, where the picture is then not linked.
+                                    Throw
                                 End Try
                             Else
                                 Dim st1 As String = "Storing Image in database for SKU " & tmpSKU

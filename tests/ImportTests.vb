@@ -18,6 +18,8 @@ Public Class ImportTests
         ' The sheets name their images in /tmp/quaneRexImages.
         Directory.CreateDirectory("/tmp/quaneRexImages")
         File.Copy(Path.Combine(DataFolder, "images", "widget.jpg"), "/tmp/quaneRexImages/widget.jpg", True)
+        ' Mono checks that each control is used on the thread that made it only when asked.
+        Control.CheckForIllegalCrossThreadCalls = True
         Dim form As New quaneRex.noP_frmImportXLS
         form.Show()
         form.txtImport.Text = Path.Combine(DataFolder, sheet)
@@ -66,6 +68,14 @@ Public Class ImportTests
         Assert.Contains("Total Inserts =0", lines)
         Assert.Equal(2, CInt(store.Scalar("SELECT COUNT(*) FROM Nop_Product")))
         Assert.Equal(2, CInt(store.Scalar("SELECT COUNT(*) FROM Nop_Product_Category_Mapping WHERE ProductID = " & id)))
+
+        ' Pictures kept on disk go to a folder that is not there: reported, and not linked.
+        Dim pictures As Integer = CInt(store.Scalar("SELECT COUNT(*) FROM Nop_ProductPicture WHERE ProductID = " & id))
+        store.Scalar("UPDATE Nop_Setting SET Value = N'false' WHERE Name = N'Media.Images.StoreInDB'")
+        lines = Import("products.xls", False)
+        store.Scalar("UPDATE Nop_Setting SET Value = N'true' WHERE Name = N'Media.Images.StoreInDB'")
+        Assert.Contains(lines, Function(l) l.StartsWith("Could not create image for SKU W-001"))
+        Assert.Equal(pictures, CInt(store.Scalar("SELECT COUNT(*) FROM Nop_ProductPicture WHERE ProductID = " & id)))
     End Sub
 
     <Fact>
@@ -79,6 +89,10 @@ Public Class ImportTests
         Assert.Contains(lines, Function(l) l.StartsWith("Could not find image for SKU E-2"))
         Assert.Contains("Total Exceptions =5", lines)
         Assert.Contains(File.ReadAllLines(Path.Combine(Application.StartupPath, "MassUpdate.txt")), Function(l) l = "Total Exceptions =5")
+        ' A cell that can't be converted fails its row.
+        lines = Import("badflag.xls", True)
+        Assert.Contains("Exception: Conversion from string ""yes"" to type 'Boolean' is not valid. Name =Flag", lines)
+        Assert.Contains("Total Exceptions =1", lines)
     End Sub
 
     <Fact>
@@ -92,6 +106,8 @@ Public Class ImportTests
     Public Sub SheetWithoutAColumnIsAProblem()
         Dim status As String = Nothing
         Import("nocolumn.xls", True, status)
+        Assert.StartsWith("Problem with the file!", status)
+        Import("missing.xls", True, status)
         Assert.StartsWith("Problem with the file!", status)
     End Sub
 End Class
