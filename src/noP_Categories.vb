@@ -157,7 +157,7 @@ Public Class noP_Categories
 
         lblNode.Text = DisplayOrderID
 
-        lblPID.Text = NodeID
+        lblPID.Text = ParentID
 
         End Sub
 
